@@ -1,6 +1,6 @@
 Imports System.Security.Cryptography
 
-Module Module1
+Public Module Module1
 
 
     Function StrLeft(InString As String, LeftLen As Integer) As String

@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
     Function StrLeft(InString As String, LeftLen As Integer) As String
         ' Whitespace-only input returns empty text, not the spaces.
         If Trim(InString) = "" Then
